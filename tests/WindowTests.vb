@@ -13,7 +13,6 @@ Public Class WindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        MyProject.Forms.music = Nothing
         MyProject.Forms.notice = Nothing
         MyProject.Forms.sen = Nothing
         MyProject.Forms.Form1 = Nothing
