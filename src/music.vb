@@ -10,11 +10,10 @@ Public Class music
     End Sub
 
     Private Sub importdiag_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles importdiag.FileOk
-        Dim a As String
-        For Each a In importdiag.FileNames
+        For Each fileName As String In importdiag.FileNames
             ' Full paths are stored, duplicates included, so Play can hand the selection to the
             ' player.
-            playlist.Items.Add(a)
+            playlist.Items.Add(fileName)
         Next
     End Sub
 End Class
